@@ -1,0 +1,44 @@
+Imports System.Windows.Forms
+Imports System.Text
+
+Module Module1
+
+	Public DOSList As TreeNode
+
+	Public XmlPathName As String = "bat.xml"
+
+	Public Function GalnoTia(ByVal url_Link As String, ByVal IsGb2312 As Boolean)
+		On Error Resume Next
+		''得到API中Xmlhttp.Send的ResponseBody信息
+		Dim Rs
+		Dim Xmlhttp
+		Xmlhttp = CreateObject("Microsoft.XMLHttp")
+		Xmlhttp.Open("GET", url_Link, False)
+		Xmlhttp.Send()
+		If IsGb2312 = True Then
+			' The raw bytes are decoded with the system ANSI code page.
+			Rs = Xmlhttp.ResponseBody
+			GalnoTia = Encoding.Default.GetString(Rs)
+		Else
+			Rs = Xmlhttp.ResponseText
+			GalnoTia = Rs.ToString()
+		End If
+		Xmlhttp = Nothing
+	End Function
+
+	Public Function GetString(ByVal PostString As String, ByVal StartString As String, ByVal EndString As String) As String
+		On Error GoTo 112
+		Dim BeginCell As Integer
+		Dim EndCell As Integer
+		BeginCell = InStr(PostString, StartString)
+		' A missing StartString makes InStr start at 0, which raises an error, so the jump to 112
+		' returns Nothing.
+		EndCell = InStr(BeginCell, PostString, EndString)
+		If Not (BeginCell = 0) And Not (EndCell = 0) Then
+			' For "a[b]c" with "[" and "]", this returns "b".
+			GetString = Mid(PostString, BeginCell + Len(StartString), EndCell - BeginCell - Len(StartString))
+		End If
+112:
+	End Function
+	Public DosAdd_or_Edit As Boolean
+End Module
