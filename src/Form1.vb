@@ -36,8 +36,8 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' AdHtmlGet and timerCall run off the UI thread and write label text directly. This
-        ' setting keeps those writes from throwing.
+        ' AdHtmlGet and timerCall run off the UI thread and hand their label writes to it through
+        ' Me.Invoke.
         Me.CheckForIllegalCrossThreadCalls = False
         返回_Click(e, e)
         Me.Show()
@@ -127,7 +127,7 @@ Public Class Form1
         ' by the marker.
         If TVDosList.GetNodeAt(e.X, e.Y) IsNot Nothing AndAlso InStr(TVDosList.GetNodeAt(e.X, e.Y).Name, "[Bat编辑器]分类") = 0 AndAlso Split(TVDosList.GetNodeAt(e.X, e.Y).Name, "|||")(4) = "false" AndAlso Split(TVDosList.GetNodeAt(e.X, e.Y).Name, "|||")(6) = "false" Then
 
-            RichTextBox1.AppendText(Split(TVDosList.GetNodeAt(e.X, e.Y).Text, " ")(0) & vbCrLf)
+            RichTextBox1.AppendText(Split(TVDosList.GetNodeAt(e.X, e.Y).Text, "|")(0) & vbCrLf)
         End If
 
     End Sub
@@ -279,6 +279,10 @@ Public Class Form1
         ToolStrip保存_Click(e, e)
     End Sub
 
+    Private Sub 生成RToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 生成RToolStripMenuItem.Click
+        ToolStrip生成_Click(e, e)
+    End Sub
+
     Private Sub 蓝梦网络ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 蓝梦网络ToolStripMenuItem.Click
         Process.Start("iexplore.exe", "http://www.studio-site.example")
     End Sub
@@ -322,6 +326,10 @@ Public Class Form1
     End Sub
     Private Sub timerCall(ByVal state As Object)
 
+        If Me.InvokeRequired Then
+            Me.Invoke(New TimerCallback(AddressOf timerCall), state)
+            Exit Sub
+        End If
         ' The current entry is read before the index advances. For example, with three entries the
         ' order is 0, 1, 2, 0.
         Dim SplitADHtml As String() = Split(ADHtmlTextLink(ADI), ":::")
@@ -352,6 +360,7 @@ Public Class Form1
         ' The status section splits on ":::" into remote version, message and link. The notice is
         ' shown only when the section is non-empty and the remote version differs from the local
         ' one.
+        Me.Invoke(New MethodInvoker(Sub()
         If ADHtmlState <> "" And My.Application.Info.Version.ToString() <> ADHtmlStates(0) Then
             ToolStripStatusLabel1.LinkColor = Color.Red
             ToolStripStatusLabel1.IsLink = True
@@ -372,6 +381,7 @@ Public Class Form1
             ToolStripStatusLabel1.ForeColor = Color.Black
             ToolStripStatusLabel1.Text = "版本信息：" & My.Application.Info.Version.ToString()
         End If
+        End Sub))
         ADHtml = GetString(ADHtml, "{文字链接}", "{/文字链接}")
         ' Each entry is "text:::link". timerCall reads index 1 with no check, so every entry needs
         ' the ":::" part.
