@@ -48,8 +48,6 @@ Public Module Ui
         Setup()
         If Xml Is Nothing Then File.Delete(XmlPathName) Else File.WriteAllText(XmlPathName, Xml)
         Dim f As Form1 = Global.Bat编辑器Net2.My.MyProject.Forms.Form1
-        ' Mono's LinkLabel throws when it takes the focus on Show in a second Form1 of the process.
-        f.LinkLabel1.TabStop = False
         f.Show()
         WaitFor(Function() f.TVDosList.Nodes.Count > 0 OrElse f.IsDisposed)
         Return f
@@ -119,6 +117,23 @@ Public Module Ui
     Public Function Reply(ByVal Result As DialogResult) As Func(Of Form, Boolean)
         Return Function(f)
                    f.DialogResult = Result
+                   Return True
+               End Function
+    End Function
+
+    ''' <summary>An answer that types a path into a file dialog and accepts it.</summary>
+    Public Function Pick(ByVal FileName As String) As Func(Of Form, Boolean)
+        Return Function(d)
+                   d.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = FileName
+                   CType(d.AcceptButton, Button).PerformClick()
+                   Return True
+               End Function
+    End Function
+
+    ''' <summary>An answer that accepts a dialog as it stands.</summary>
+    Public Function Accept() As Func(Of Form, Boolean)
+        Return Function(d)
+                   CType(d.AcceptButton, Button).PerformClick()
                    Return True
                End Function
     End Function
