@@ -130,10 +130,10 @@ Public Module Ui
                End Function
     End Function
 
-    ''' <summary>An answer that accepts a dialog as it stands.</summary>
+    ''' <summary>An answer that presses OK in a font or colour dialog.</summary>
     Public Function Accept() As Func(Of Form, Boolean)
         Return Function(d)
-                   CType(d.AcceptButton, Button).PerformClick()
+                   d.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
                    Return True
                End Function
     End Function
