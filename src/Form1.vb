@@ -43,9 +43,6 @@ Public Class Form1
         Me.Show()
         ToolStripStatusLabel1.Text = "版本：" & My.Application.Info.Version.ToString & " "
         t = New Thread(AddressOf AdHtmlGet)
-        ' Mono loses the abort that FormClosed sends while a poll is inside a late-bound call, so
-        ' a background thread keeps a poll that still runs from holding the program open.
-        t.IsBackground = True
         t.Start()
         Form2.Show()
         Form2.Hide()

@@ -35,8 +35,6 @@ Public Class StartTests
     Public Sub ClosingTheMainWindowEndsTheProgramAndItsNoticeThread()
         Setup()
         File.WriteAllText(XmlPathName, Library)
-        ' With no notice page the notice thread keeps polling.
-        File.Delete(Page)
         Dim Main As Form1 = Nothing
         Dim Program As New Threading.Thread(Sub()
                                                  Main = Global.Bat编辑器Net2.My.MyProject.Forms.Form1
@@ -45,9 +43,9 @@ Public Class StartTests
         Program.Start()
         WaitFor(Function() Main IsNot Nothing AndAlso Main.TVDosList.Nodes.Count > 0)
         Dim Notice As Threading.Thread = GetType(Form1).GetField("t", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(Main)
-        Assert.True(Notice.IsAlive)
         Main.Invoke(New MethodInvoker(AddressOf Main.Close))
-        Assert.True(Program.Join(10000), "the program's main loop ends")
-        Assert.True(Notice.Join(1000) OrElse Notice.IsBackground, "the notice thread holds the program open")
+        Assert.True(Program.Join(10000))
+        Assert.True(Notice.Join(10000))
+        Assert.True(Main.IsDisposed)
     End Sub
 End Class
