@@ -48,4 +48,22 @@ Public Class StartTests
         Assert.True(Notice.Join(10000))
         Assert.True(Main.IsDisposed)
     End Sub
+
+    <Fact>
+    Public Sub AboutBoxShowsTheVersionAndGivesTheWindowBack()
+        Dim f As Form1 = Open()
+        Try
+            f.关于Bat编辑器ToolStripMenuItem.PerformClick()
+            Dim About As AboutBox1 = Global.Bat编辑器Net2.My.MyProject.Forms.AboutBox1
+            Assert.False(f.Enabled)
+            Assert.True(About.Visible)
+            Assert.Equal("版本 1.0.0.0", About.LabelVersion.Text)
+            About.OKButton.PerformClick()
+            Pump(100)
+            Assert.True(About.IsDisposed)
+            Assert.True(f.Enabled)
+        Finally
+            Close(f)
+        End Try
+    End Sub
 End Class
