@@ -79,7 +79,7 @@ Public Module Ui
     ''' Runs Act, answering each modal dialog it opens in turn with the next of Answers, and
     ''' returns the texts those dialogs showed.
     ''' </summary>
-    Public Function Answer(ByVal Act As Action, ByVal ParamArray Answers As Func(Of Form, Boolean)()) As List(Of String)
+    Public Function Answer(ByVal Act As Action, ByVal ParamArray Answers As Action(Of Form)()) As List(Of String)
         Dim Seen As New List(Of String)
         Dim Before As New List(Of Form)
         For Each f As Form In Application.OpenForms
@@ -90,7 +90,8 @@ Public Module Ui
                                   For Each f As Form In Application.OpenForms
                                       If Not Before.Contains(f) AndAlso f.Modal AndAlso Seen.Count < Answers.Length Then
                                           Seen.Add(Texts(f))
-                                          If Answers(Seen.Count - 1)(f) Then Before.Add(f)
+                                          Before.Add(f)
+                                          Answers(Seen.Count - 1)(f)
                                           Exit For
                                       End If
                                   Next
@@ -104,7 +105,7 @@ Public Module Ui
         Return Seen
     End Function
 
-    ''' <summary>The text a dialog shows, from its string fields and its controls.</summary>
+    ''' <summary>The text a dialog shows: its title and its string fields.</summary>
     Private Function Texts(ByVal f As Form) As String
         Dim s As String = f.Text
         For Each Field As FieldInfo In f.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
@@ -114,28 +115,21 @@ Public Module Ui
     End Function
 
     ''' <summary>An answer that closes a message box or dialog with the given result.</summary>
-    Public Function Reply(ByVal Result As DialogResult) As Func(Of Form, Boolean)
-        Return Function(f)
-                   f.DialogResult = Result
-                   Return True
-               End Function
+    Public Function Reply(ByVal Result As DialogResult) As Action(Of Form)
+        Return Sub(f) f.DialogResult = Result
     End Function
 
     ''' <summary>An answer that types a path into a file dialog and accepts it.</summary>
-    Public Function Pick(ByVal FileName As String) As Func(Of Form, Boolean)
-        Return Function(d)
+    Public Function Pick(ByVal FileName As String) As Action(Of Form)
+        Return Sub(d)
                    d.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = FileName
                    CType(d.AcceptButton, Button).PerformClick()
-                   Return True
-               End Function
+               End Sub
     End Function
 
     ''' <summary>An answer that presses OK in a font or colour dialog.</summary>
-    Public Function Accept() As Func(Of Form, Boolean)
-        Return Function(d)
-                   d.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
-                   Return True
-               End Function
+    Public Function Accept() As Action(Of Form)
+        Return Sub(d) d.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
     End Function
 
     ''' <summary>Raises a protected On... event method of a control, as a user's input does.</summary>
