@@ -79,7 +79,7 @@ Public Class Form3
 
     Private Sub 添加_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 添加.Click
         '这里是添加的Click事件
-        On Error Resume Next
+        On Error GoTo 112
         If Trim(标题.Text) = "" Or Trim(命令.Text) = "" Or Trim(命令说明.Text) = "" Then
             MsgBox("标题、命令、说明不能为空！")
             Exit Sub
@@ -180,6 +180,10 @@ Public Class Form3
 
         Close()
         Form1.重载列表ToolStripMenuItem_Click(e, e)
+        Exit Sub
+112:
+        ' The list file could not be read or written: the form stays open with the user's input.
+        MsgBox("缺少 " & XmlPathName & " 文件或 " & XmlPathName & " 文件数据有误，命令未保存：" & Err.Description)
     End Sub
 
 End Class

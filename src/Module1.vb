@@ -31,9 +31,9 @@ Module Module1
 		Dim BeginCell As Integer
 		Dim EndCell As Integer
 		BeginCell = InStr(PostString, StartString)
-		' A missing StartString makes InStr start at 0, which raises an error, so the jump to 112
-		' returns Nothing.
-		EndCell = InStr(BeginCell, PostString, EndString)
+		' The search for EndString starts after StartString. A missing StartString leaves BeginCell
+		' at 0, so Nothing is returned.
+		EndCell = InStr(BeginCell + Len(StartString), PostString, EndString)
 		If Not (BeginCell = 0) And Not (EndCell = 0) Then
 			' For "a[b]c" with "[" and "]", this returns "b".
 			GetString = Mid(PostString, BeginCell + Len(StartString), EndCell - BeginCell - Len(StartString))

@@ -140,6 +140,11 @@ Public Class LibraryTests
             Raise(d.可选参数列表, "OnMouseDown", At(d.可选参数列表.Nodes(0), MouseButtons.Right))
             d.删除参数ToolStripMenuItem.PerformClick()
             Assert.Equal({"b：y"}, d.可选参数列表.Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text))
+
+            File.WriteAllText(XmlPathName, "<batlist>")
+            Assert.Contains("命令未保存", Answer(Sub() d.添加.PerformClick(), Reply(DialogResult.OK)).Single())
+            Assert.False(d.IsDisposed)
+            Assert.Equal("<batlist>", File.ReadAllText(XmlPathName))
             Close(d)
         Finally
             Close(f)

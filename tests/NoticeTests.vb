@@ -54,5 +54,6 @@ Public Class NoticeTests
         Assert.Equal("b", GetString("a[b]c", "[", "]"))
         Assert.Null(GetString("abc]", "[", "]"))
         Assert.Null(GetString("a[bc", "[", "]"))
+        Assert.Equal("x", GetString("<a href=""x"">", "href=""", """"))
     End Sub
 End Class
