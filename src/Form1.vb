@@ -349,11 +349,11 @@ Public Class Form1
     End Sub
     Private Sub AdHtmlGet()
    
-        ADHtml = GalnoTia("http://forum-site.example/bbs/thread-2865-1-1.html", True)
+        ADHtml = GetHtml("http://forum-site.example/bbs/thread-2865-1-1.html", True)
         ' Repeats the call with no pause until it returns a non-empty string. Nothing below runs
         ' before that, but this is a background thread, so the form stays responsive.
         Do While ADHtml = ""
-            ADHtml = GalnoTia("http://forum-site.example/bbs/thread-2865-1-1.html", True)
+            ADHtml = GetHtml("http://forum-site.example/bbs/thread-2865-1-1.html", True)
         Loop
         Dim ADHtmlState As String = GetString(ADHtml, "{状态栏信息}", "{/状态栏信息}")
         Dim ADHtmlStates As String() = Split(ADHtmlState, ":::")

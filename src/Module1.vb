@@ -7,7 +7,7 @@ Module Module1
 
 	Public XmlPathName As String = "bat.xml"
 
-	Public Function GalnoTia(ByVal url_Link As String, ByVal IsGb2312 As Boolean)
+	Public Function GetHtml(ByVal url_Link As String, ByVal IsGb2312 As Boolean)
 		On Error Resume Next
 		''得到API中Xmlhttp.Send的ResponseBody信息
 		Dim Rs
@@ -18,10 +18,10 @@ Module Module1
 		If IsGb2312 = True Then
 			' The raw bytes are decoded with the system ANSI code page.
 			Rs = Xmlhttp.ResponseBody
-			GalnoTia = Encoding.Default.GetString(Rs)
+			GetHtml = Encoding.Default.GetString(Rs)
 		Else
 			Rs = Xmlhttp.ResponseText
-			GalnoTia = Rs.ToString()
+			GetHtml = Rs.ToString()
 		End If
 		Xmlhttp = Nothing
 	End Function

@@ -1,6 +1,6 @@
 ' Stand-in for the Windows COM component Microsoft.XMLHttp, which this machine doesn't have.
 ' It is compiled into the program, so CreateObject("Microsoft.XMLHttp") finds it by its ProgId.
-' Only the members that GalnoTia calls are here; the request is a real HTTP GET.
+' Only the members that GetHtml calls are here; the request is a real HTTP GET.
 Imports System.Net
 Imports System.Runtime.InteropServices
 
