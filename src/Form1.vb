@@ -339,9 +339,7 @@ Public Class Form1
             ADI = ADI + 1
         End If
         If InStr(SplitADHtml(0), "[版本信息]") > 0 Then
-            Dim txt As String
-            txt = SplitADHtml(0)
-            LinkLabel1.Text = txt.Replace("[版本信息]", My.Application.Info.Version.ToString())
+            LinkLabel1.Text = SplitADHtml(0).Replace("[版本信息]", My.Application.Info.Version.ToString())
         Else
             LinkLabel1.Text = SplitADHtml(0)
         End If
@@ -365,10 +363,7 @@ Public Class Form1
             ToolStripStatusLabel1.LinkColor = Color.Red
             ToolStripStatusLabel1.IsLink = True
             If InStr(ADHtmlStates(1), "[版本信息]") > 0 Then
-                Dim txt As String
-                txt = ADHtmlStates(1)
-                txt = txt.Replace("[最新版本信息]", "：" & ADHtmlStates(0))
-                ToolStripStatusLabel1.Text = txt.Replace("[版本信息]", My.Application.Info.Version.ToString())
+                ToolStripStatusLabel1.Text = ADHtmlStates(1).Replace("[最新版本信息]", "：" & ADHtmlStates(0)).Replace("[版本信息]", My.Application.Info.Version.ToString())
             Else
                 ToolStripStatusLabel1.Text = ADHtmlStates(1)
             End If

@@ -10,18 +10,15 @@ Module Module1
 	Public Function GetHtml(ByVal url_Link As String, ByVal IsGb2312 As Boolean)
 		On Error Resume Next
 		''得到API中Xmlhttp.Send的ResponseBody信息
-		Dim Rs
 		Dim Xmlhttp
 		Xmlhttp = CreateObject("Microsoft.XMLHttp")
 		Xmlhttp.Open("GET", url_Link, False)
 		Xmlhttp.Send()
 		If IsGb2312 = True Then
 			' The raw bytes are decoded with the system ANSI code page.
-			Rs = Xmlhttp.ResponseBody
-			GetHtml = Encoding.Default.GetString(Rs)
+			GetHtml = Encoding.Default.GetString(Xmlhttp.ResponseBody)
 		Else
-			Rs = Xmlhttp.ResponseText
-			GetHtml = Rs.ToString()
+			GetHtml = Xmlhttp.ResponseText
 		End If
 		Xmlhttp = Nothing
 	End Function
