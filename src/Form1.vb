@@ -348,11 +348,15 @@ Public Class Form1
     Private Sub AdHtmlGet()
    
         ADHtml = GetHtml("http://forum-site.example/bbs/thread-2865-1-1.html", True)
-        ' Repeats the call with no pause until it returns a non-empty string. Nothing below runs
-        ' before that, but this is a background thread, so the form stays responsive.
-        Do While ADHtml = ""
+        ' Repeats the call with no pause until it returns a non-empty string or the window is
+        ' gone. Nothing below runs before that, but this is a background thread, so the form stays
+        ' responsive.
+        Do While ADHtml = "" And Me.IsHandleCreated
             ADHtml = GetHtml("http://forum-site.example/bbs/thread-2865-1-1.html", True)
         Loop
+        ' On Mono, the abort from Form1_FormClosed is lost when it lands in GetHtml's On Error
+        ' Resume Next, so the thread stops here once the window is gone.
+        If Not Me.IsHandleCreated Then Exit Sub
         Dim ADHtmlState As String = GetString(ADHtml, "{状态栏信息}", "{/状态栏信息}")
         Dim ADHtmlStates As String() = Split(ADHtmlState, ":::")
         ' The status section splits on ":::" into remote version, message and link. The notice is

@@ -35,6 +35,8 @@ Public Class StartTests
     Public Sub ClosingTheMainWindowEndsTheProgramAndItsNoticeThread()
         Setup()
         File.WriteAllText(XmlPathName, Library)
+        ' With no notice page to fetch, the notice thread is still at it when the window closes.
+        File.Delete(Page)
         Dim Main As Form1 = Nothing
         Dim Program As New Threading.Thread(Sub()
                                                  Main = Global.Bat编辑器Net2.My.MyProject.Forms.Form1
